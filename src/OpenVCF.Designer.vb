@@ -152,6 +152,7 @@ Partial Class OpenVCF
         Me.DG.Name = "DG"
         DataGridViewCellStyle9.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DG.RowsDefaultCellStyle = DataGridViewCellStyle9
+        Me.DG.RowTemplate.Height = 30
         Me.DG.Size = New System.Drawing.Size(862, 422)
         Me.DG.TabIndex = 217
         '

@@ -79,6 +79,7 @@ Partial Class SendVCF
         Me.DG.Name = "DG"
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DG.RowsDefaultCellStyle = DataGridViewCellStyle2
+        Me.DG.RowTemplate.Height = 30
         Me.DG.Size = New System.Drawing.Size(862, 501)
         Me.DG.TabIndex = 239
         '
