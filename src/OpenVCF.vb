@@ -529,8 +529,8 @@ Public Class OpenVCF
             ' 2.
             ExecuteQuery("UPDATE Member SET sn = " & c + 1 & " WHERE SN = " & DG.Rows(c).Cells(0).Value & " and Phone = '" & Replace(Convert.ToString(DG.Rows(c).Cells(2).Value), "'", "''") & "'")
         Next
-        ' The grid is not reloaded here, so Reg_No shows the old numbers until the next refresh or
-        ' search.
+        ' The grid is reloaded so Reg_No shows the new numbers.
+        ShowInGrid(DG, "Select SN as Reg_No, NAmex as Name_, Phone from Member order by Namex asc")
         objA.Dispose()
         lblCount.Text = DG.Rows.Count - 1
     End Sub
