@@ -35,11 +35,10 @@ Public Class MDIParent1
     End Sub
 
     Private Sub EditMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenMenu.Click
-        ' Only children whose caption is exactly "OpenVCF" are closed first, so the new window
-        ' stays the only copy; if that caption changes, copies pile up. MdiChildren returns an
-        ' array, so closing forms inside the loop is fine.
+        ' Children named "OpenVCF" are closed first, so the new window stays the only copy.
+        ' MdiChildren returns an array, so closing forms inside the loop is fine.
         For Each form As Form In Me.MdiChildren
-            If form.Text = "OpenVCF" Then
+            If form.Name = "OpenVCF" Then
                 form.Close()
             End If
         Next
