@@ -197,12 +197,12 @@ Public Class SendVCF
         DG.Columns.Add("", "")
         DG.Columns.Add("", "")
         DG.Columns.Add("", "")
-        ' The header line is loaded as a data row too. A line like "Reg_No,Name_,Phone," splits
-        ' into four parts, the last one empty.
+        ' The header line is loaded as a data row too. Each line ends in a comma, which is dropped
+        ' so "Reg_No,Name_,Phone," splits into the grid's three columns.
         Dim lines() As String = IO.File.ReadAllLines("d:\" & txtName.Text & ".csv")
         Dim line As String
         For Each line In lines
-            DG.Rows.Add(line.Split(","c))
+            DG.Rows.Add(line.TrimEnd(","c).Split(","c))
         Next
         Try
             DG.Columns.Item(0).Width = 100
