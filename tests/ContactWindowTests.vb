@@ -85,9 +85,7 @@ Public Class ContactWindowTests
     <Fact>
     Public Sub SearchListsNamesOrPhonesHoldingTheText()
         Using main = ShowMain()
-            Dim win = OpenContacts(main)
-            AddContact(win, "Ann", "111")
-            AddContact(win, "Bob", "222")
+            Dim win = OpenWithAnnAndBob(main)
             win.txtSearch.Text = "bo"
             Assert.Equal({"2|Bob|222"}, Shown(win.DG))
             win.txtSearch.Text = "11"
@@ -99,9 +97,7 @@ Public Class ContactWindowTests
     <Fact>
     Public Sub RowClickAndArrowKeysShowTheRowInTheLabels()
         Using main = ShowMain()
-            Dim win = OpenContacts(main)
-            AddContact(win, "Ann", "111")
-            AddContact(win, "Bob", "222")
+            Dim win = OpenWithAnnAndBob(main)
             Click(win, 1)
             Assert.Equal("2|Bob|222", Labels(win))
             win.DG.CurrentCell = win.DG.Rows(1).Cells(0)
@@ -116,9 +112,7 @@ Public Class ContactWindowTests
     <Fact>
     Public Sub DeleteSelectedRemovesTheContactOnlyAfterYes()
         Using main = ShowMain()
-            Dim win = OpenContacts(main)
-            AddContact(win, "Ann", "111")
-            AddContact(win, "Bob", "222")
+            Dim win = OpenWithAnnAndBob(main)
             Click(win, 0)
             Answering(DialogResult.No, AddressOf win.BtnDelete.PerformClick)
             Assert.Equal(2, Members().Count)
@@ -131,9 +125,7 @@ Public Class ContactWindowTests
     <Fact>
     Public Sub DeleteMultipleRemovesTheSelectedRows()
         Using main = ShowMain()
-            Dim win = OpenContacts(main)
-            AddContact(win, "Ann", "111")
-            AddContact(win, "Bob", "222")
+            Dim win = OpenWithAnnAndBob(main)
             AddContact(win, "Cid", "333")
             win.DG.ClearSelection()
             win.DG.Rows(0).Selected = True
@@ -157,6 +149,14 @@ Public Class ContactWindowTests
             Assert.Equal({"2|Bob|222|-"}, Members())
         End Using
     End Sub
+
+    ''' <summary>Opens the contact window and adds Ann (111) and Bob (222) through it.</summary>
+    Private Shared Function OpenWithAnnAndBob(main As MDIParent1) As OpenVCF
+        Dim win = OpenContacts(main)
+        AddContact(win, "Ann", "111")
+        AddContact(win, "Bob", "222")
+        Return win
+    End Function
 
     Private Shared Sub Raise(grid As DataGridView, name As String, e As EventArgs)
         GetType(DataGridView).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(grid, {e})
