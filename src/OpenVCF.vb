@@ -508,6 +508,7 @@ Public Class OpenVCF
             If DG.Rows(c).Selected = True Then ExecuteQuery("DELETE  FROM Member WHERE SN = " & DG.Rows(c).Cells(0).Value)
         Next
         ShowInGrid(DG, "Select SN as Reg_No, NAmex as Name_, Phone from Member order by Namex asc")
+        lblCount.Text = DG.Rows.Count - 1
         objA.Dispose()
     End Sub
 

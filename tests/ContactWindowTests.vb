@@ -133,6 +133,7 @@ Public Class ContactWindowTests
             Answering(DialogResult.Yes, AddressOf win.btnMultiple.PerformClick)
             Assert.Equal({"2|Bob|222|-"}, Members())
             Assert.Equal({"2|Bob|222"}, Shown(win.DG))
+            Assert.Equal("1", win.lblCount.Text)
         End Using
     End Sub
 
