@@ -320,7 +320,7 @@ Public Class OpenVCF
             FindLastValue = 1
         End Try
 
-        If PhoneCol = "" Then PhoneCol = FindLastValue
+        If ColPhone = "" Then ColPhone = FindLastValue
         ' A phone already in Member is skipped without notice. This keeps Phone unique, which the
         ' renumbering in btnRefresh_Click relies on.
         If FindPhoneEXIST(ColPhone) = False Then
@@ -329,9 +329,9 @@ Public Class OpenVCF
             qstr = "insert into Member values(" & FindLastValue & ", '" & Replace(ColName1, "'", "''") & "', '" & Replace(ColPhone, "'", "''") & "', '" & Replace(ColEmail, "'", "''") & "', '" _
             & Replace(ColPhone, "'", "''") & "', '" & "-" & "', '" & Replace(ColPhone, "'", "''") & "', '" & "-" & "', '" & "-" & "', '" & "- -" & "', '" & Replace(ColPhone, "'", "''") & "', '" & "VCF Data" & "', '" _
             & "-" & "', '" & "-" & "', '" & "-" & "', '" & "-" & "', '" & "-" & "', '" & "-" & "')"
-            ' PhoneCol is only ever set to FindLastValue above, which is never empty, so this
+            ' An empty phone was set to FindLastValue above, which is never empty, so this
             ' condition holds.
-            If PhoneCol <> "" Then
+            If ColPhone <> "" Then
                 ExecuteQuery(qstr)
             End If
         End If

@@ -46,8 +46,8 @@ Public Class ContactWindowTests
         Using main = ShowMain()
             Dim win = OpenContacts(main)
             Dim again = Card1.Select(Function(l) l.Replace("Bob Stone", "Bob Again")).ToArray()
-            Import(win, Card1.Concat({"BEGIN:VCARD", "FN:No Phone", "END:VCARD"}).Concat(again).ToArray())
-            Assert.Equal({"1|Bob Stone|5550001111|TYPE=HOME:bob@example.org", "2|No Phone||"}, Members())
+            Import(win, Card1.Concat({"BEGIN:VCARD", "FN:No Phone", "END:VCARD", "BEGIN:VCARD", "FN:No Phone Two", "END:VCARD"}).Concat(again).ToArray())
+            Assert.Equal({"1|Bob Stone|5550001111|TYPE=HOME:bob@example.org", "2|No Phone|2|", "3|No Phone Two|3|"}, Members())
         End Using
     End Sub
 
