@@ -74,6 +74,8 @@ Public Class SendVCF
     ''' </summary>
     Sub ShowInGrid(ByVal DGG As Object, ByVal str As String)
         DGG.DataSource = Nothing
+        ' Drops the unbound columns that Read CSV adds, so the rows start at Reg_No again.
+        DGG.Columns.Clear()
         Dim datasetx As New DataSet
         Dim adopterx As New SQLiteDataAdapter
         Dim connectx As New SQLiteConnection
@@ -199,7 +201,12 @@ Public Class SendVCF
         DG.Columns.Add("", "")
         ' The header line is loaded as a data row too. Each line ends in a comma, which is dropped
         ' so "Reg_No,Name_,Phone," splits into the grid's three columns.
-        Dim lines() As String = IO.File.ReadAllLines("d:\" & txtName.Text & ".csv")
+        Dim lines() As String = {}
+        Try
+            lines = IO.File.ReadAllLines("d:\" & txtName.Text & ".csv")
+        Catch ex As Exception
+            MsgBox(ex.Message(), MsgBoxStyle.Exclamation, Me.Text)
+        End Try
         Dim line As String
         For Each line In lines
             DG.Rows.Add(line.TrimEnd(","c).Split(","c))

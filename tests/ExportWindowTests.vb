@@ -43,6 +43,10 @@ Public Class ExportWindowTests
             Export(win, win.btnCSV, "again", 0, 1)
             win.BTNREADcsv.PerformClick()
             Assert.Equal({"Reg_No|Name_|Phone", "2|Ann Lee|5550001111", "1|Bob Stone|5550002222"}, Shown(win.DG))
+            win.txtName.Text = "missing"
+            Assert.Equal(1, Answering(DialogResult.OK, AddressOf win.BTNREADcsv.PerformClick))
+            win.txtSearch.Text = "Ann"
+            Assert.Equal({"2|Ann Lee|5550001111"}, Shown(win.DG))
         End Using
     End Sub
 
