@@ -75,7 +75,7 @@ Public Class OpenVCF
             Try
                 GetData()
             Catch ex As Exception
-
+                MsgBox(ex.Message(), MsgBoxStyle.Exclamation, Me.Text)
             End Try
 
         End If
@@ -161,6 +161,7 @@ Public Class OpenVCF
             Loop While SpaceLine <> "aaaaa"
 
         End If
+        mStream.Close()
 
         ' Tables.Add throws if the table is already in the DataSet, so it is added only on the
         ' first import.
@@ -399,7 +400,9 @@ Public Class OpenVCF
             End Try
 
         Catch ex As Exception
+            MsgBox(ex.Message(), MsgBoxStyle.Exclamation, Me.Text)
         End Try
+        tempConnection.Dispose()
     End Sub
 
     Private Sub txtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearch.TextChanged

@@ -99,7 +99,7 @@ Public Class SendVCF
             adopterx.Fill(datasetx)
 
             ' If the query fails, Tables(0) does not exist and this throws into the outer Catch,
-            ' so the grid stays empty.
+            ' which shows the error and leaves the grid empty.
             DGG.DataSource = datasetx.Tables(0)
             Try
                 ' The widths assume the column order Reg_No, Name_, Phone. A result with fewer
@@ -113,7 +113,9 @@ Public Class SendVCF
 
             End If
         Catch ex As Exception
+            MsgBox(ex.Message(), MsgBoxStyle.Exclamation, Me.Text)
         End Try
+        connectx.Dispose()
     End Sub
 #End Region
 
@@ -174,9 +176,10 @@ Public Class SendVCF
                 For Each cell As DataGridViewCell In row.Cells
                     Try
                         ' Commas inside values become semicolons so each row splits back into the
-                        ' same fields. A cell with no value throws and is left out.
+                        ' same fields. A cell with no value throws and is written as an empty field.
                         result = result & cell.Value.ToString.Replace(",", ";") & ","
                     Catch ex As Exception
+                        result = result & ","
                     End Try
                 Next
                 result = result & vbCrLf
