@@ -9,7 +9,7 @@ Public Class MDIParent1
         LayoutMdi(MdiLayout.Cascade)
     End Sub
 
-    Private Sub TileVerticleToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TileVerticalToolStripMenuItem.Click
+    Private Sub TileVerticalToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TileVerticalToolStripMenuItem.Click
         LayoutMdi(MdiLayout.TileVertical)
     End Sub
 
@@ -34,7 +34,7 @@ Public Class MDIParent1
         Application.Exit()
     End Sub
 
-    Private Sub EditMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenMenu.Click
+    Private Sub OpenMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenMenu.Click
         ' Children named "OpenVCF" are closed first, so the new window stays the only copy.
         ' MdiChildren returns an array, so closing forms inside the loop is fine.
         For Each form As Form In Me.MdiChildren

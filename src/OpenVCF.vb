@@ -415,7 +415,7 @@ Public Class OpenVCF
         lblCount.Text = DG.Rows.Count - 1
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OpenVCF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' txtSearch is empty at load, so this lists every row with a name or phone.
         ShowInGrid(DG, "Select SN as Reg_No, NAmex as Name_, Phone from Member where Namex Like '%" + Replace(txtSearch.Text, "'", "''") + "%' or Phone Like '%" + Replace(txtSearch.Text, "'", "''") + "%' " + " order by Namex asc, " + " Phone asc ")
         lblCount.Text = DG.Rows.Count - 1

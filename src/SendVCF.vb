@@ -128,7 +128,7 @@ Public Class SendVCF
         lblCount.Text = DG.Rows.Count - 1
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub SendVCF_Load(sender As Object, e As EventArgs) Handles Me.Load
         ShowInGrid(DG, "Select SN as Reg_No, NAmex as Name_, Phone from Member where Namex Like '%" & txtSearch.Text.Replace("'", "''") & "%' or Phone Like '%" & txtSearch.Text.Replace("'", "''") & "%'  order by Namex asc,  Phone asc ")
         lblCount.Text = DG.Rows.Count - 1
     End Sub
