@@ -69,8 +69,8 @@ Public Class OpenVCF
     Private Sub BtnName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnName.Click
         ' Reset on each import so the demo limit counts only cards from this file.
         NumberOfData = 0
-        Dim objA As New Wait
-        objA.Show()
+        Dim objWait As New Wait
+        objWait.Show()
         If txtFileName.Text <> "" Then
             Try
                 GetData()
@@ -79,7 +79,7 @@ Public Class OpenVCF
             End Try
 
         End If
-        objA.Dispose()
+        objWait.Dispose()
         ' Rows.Count includes the grid's blank new-row line, hence the minus one wherever lblCount
         ' is set.
         lblCount.Text = DG.Rows.Count - 1
@@ -499,10 +499,10 @@ Public Class OpenVCF
     End Sub
     Dim c As Integer
     Private Sub btnMultiple_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMultiple.Click
-        Dim objA As New Wait
-        objA.Show()
+        Dim objWait As New Wait
+        objWait.Show()
         If MsgBox("Do you need to Delete Selected data : ", MsgBoxStyle.YesNo, "?") = MsgBoxResult.No Then
-            objA.Dispose()
+            objWait.Dispose()
             Exit Sub
         End If
         ' Only rows selected as whole rows count, not single selected cells. The blank new row has
@@ -512,7 +512,7 @@ Public Class OpenVCF
         Next
         ShowInGrid(DG, "Select SN as Reg_No, NAmex as Name_, Phone from Member order by Namex asc")
         lblCount.Text = DG.Rows.Count - 1
-        objA.Dispose()
+        objWait.Dispose()
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
@@ -525,8 +525,8 @@ Public Class OpenVCF
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         ' The grid is loaded in name order first, so SN is rewritten as 1 to n in that order.
         ShowInGrid(DG, "Select SN as Reg_No, NAmex as Name_, Phone from Member order by Namex asc")
-        Dim objA As New Wait
-        objA.Show()
+        Dim objWait As New Wait
+        objWait.Show()
         For c = 0 To DG.Rows.Count - 1
             ' The phone check separates rows that briefly share an SN. For example, with Ann at SN
             ' 2 and Bob at SN 1, Ann becomes 1, then "SN = 1 and Phone = Bob's" moves only Bob to
@@ -535,7 +535,7 @@ Public Class OpenVCF
         Next
         ' The grid is reloaded so Reg_No shows the new numbers.
         ShowInGrid(DG, "Select SN as Reg_No, NAmex as Name_, Phone from Member order by Namex asc")
-        objA.Dispose()
+        objWait.Dispose()
         lblCount.Text = DG.Rows.Count - 1
     End Sub
 

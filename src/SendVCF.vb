@@ -138,10 +138,10 @@ Public Class SendVCF
             MsgBox("Please Write File Name")
             Exit Sub
         End If
-        Dim WFALSE As New Wait
+        Dim objWait As New Wait
         ' The file is created or overwritten here, even when no row ends up selected.
         Dim objWriter As New System.IO.StreamWriter("d:\" & txtName.Text & ".vcf")
-        WFALSE.Show()
+        objWait.Show()
         For c = 0 To DG.Rows.Count - 1
             If DG.Rows(c).Selected = True Then
                 objWriter.Write("BEGIN:VCARD" & vbCrLf)
@@ -152,7 +152,7 @@ Public Class SendVCF
             End If
         Next
         objWriter.Close()
-        WFALSE.Dispose()
+        objWait.Dispose()
         MsgBox("V - Card Saved in d:\" & txtName.Text & ".vcf")
     End Sub
 
@@ -161,9 +161,9 @@ Public Class SendVCF
             MsgBox("Please Write File Name")
             Exit Sub
         End If
-        Dim WFALSE As New Wait
+        Dim objWait As New Wait
         Dim result As String = String.Empty
-        WFALSE.Show()
+        objWait.Show()
         For Each column As DataGridViewColumn In DG.Columns
             result = result & column.HeaderText & ","
         Next
@@ -189,7 +189,7 @@ Public Class SendVCF
             End If
         Next
         IO.File.WriteAllText("d:\" & txtName.Text & ".csv", result)
-        WFALSE.Dispose()
+        objWait.Dispose()
         MsgBox("V - Card Saved in d:\" & txtName.Text & ".csv")
     End Sub
 
