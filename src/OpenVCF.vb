@@ -244,7 +244,7 @@ Public Class OpenVCF
 
     Public connectx As New SQLite.SQLiteConnection
     Public commandx As New SQLite.SQLiteCommand
-    Public adopterx As SQLite.SQLiteDataAdapter
+    Public adapterx As SQLite.SQLiteDataAdapter
     Public datasetx As New DataSet
     Public Readerx As SQLite.SQLiteDataReader
     Public Sub CloseConnection()
@@ -362,7 +362,7 @@ Public Class OpenVCF
         ' rows.
         DGG.DataSource = Nothing
         Dim resultSet As New DataSet
-        Dim Adoptet As New SQLite.SQLiteDataAdapter
+        Dim tempAdapter As New SQLite.SQLiteDataAdapter
         Dim tempConnection As New SQLite.SQLiteConnection
         Dim tempCommand As New SQLite.SQLiteCommand
 
@@ -387,8 +387,8 @@ Public Class OpenVCF
             tempCommand.CommandText = str
             tempCommand.Connection = tempConnection
 
-            Adoptet.SelectCommand = tempCommand
-            Adoptet.Fill(resultSet)
+            tempAdapter.SelectCommand = tempCommand
+            tempAdapter.Fill(resultSet)
 
             DGG.DataSource = resultSet.Tables(0)
             Try

@@ -40,7 +40,7 @@ Public Class SendVCF
     Dim c As Integer
     Public connectx As New SQLiteConnection
     Public commandx As New SQLiteCommand
-    Public adopterx As SQLiteDataAdapter
+    Public adapterx As SQLiteDataAdapter
     Public datasetx As New DataSet
     Public Readerx As SQLiteDataReader
 
@@ -77,7 +77,7 @@ Public Class SendVCF
         ' Drops the unbound columns that Read CSV adds, so the rows start at Reg_No again.
         DGG.Columns.Clear()
         Dim datasetx As New DataSet
-        Dim adopterx As New SQLiteDataAdapter
+        Dim adapterx As New SQLiteDataAdapter
         Dim connectx As New SQLiteConnection
         Dim commandx As New SQLiteCommand
         Try
@@ -95,8 +95,8 @@ Public Class SendVCF
         Try
             commandx.CommandText = str
             commandx.Connection = connectx
-            adopterx.SelectCommand = commandx
-            adopterx.Fill(datasetx)
+            adapterx.SelectCommand = commandx
+            adapterx.Fill(datasetx)
 
             ' If the query fails, Tables(0) does not exist and this throws into the outer Catch,
             ' which shows the error and leaves the grid empty.
